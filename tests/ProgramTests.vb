@@ -1,7 +1,7 @@
 Imports System.Threading
 Imports Xunit
 
-Public Class StartTests
+Public Class ProgramTests
 
     ' Runs the program's own Sub Main with the command line given, on a thread of its own, and
     ' closes the window it opened once that window is shown and the program is idle.
@@ -34,5 +34,23 @@ Public Class StartTests
         Assert.NotSame(form7.Icon, tracker.Icon)
         Assert.IsType(Of SPLBox_V2.Form7)(form7)
         Assert.Equal("Form7", form7.Text)
+    End Sub
+
+    <Fact>
+    Public Sub FindItLoadsTheFilledFieldsInOrder()
+        Using tracker As New SPLBox_V2.Form6
+            tracker.Show()
+            tracker.TextBox_street.Text = "1 Main St"
+            tracker.TextBox_city.Text = "Austin"
+            tracker.Button1.PerformClick()
+            Assert.Equal("http://maps.google.com/maps?q=1 Main St,+Austin,+", tracker.WebBrowser1.Url.OriginalString)
+
+            tracker.TextBox_street.Text = ""
+            tracker.TextBox_city.Text = ""
+            tracker.TextBox_state.Text = "TX"
+            tracker.TextBox_zip.Text = "78701"
+            tracker.Button1.PerformClick()
+            Assert.Equal("http://maps.google.com/maps?q=TX,+78701,+", tracker.WebBrowser1.Url.OriginalString)
+        End Using
     End Sub
 End Class
