@@ -15,18 +15,18 @@ Public Class Form6
             Dim mapUrl As New StringBuilder
             mapUrl.Append("http://maps.google.com/maps?q=")
             If Me.TextBox_street.Text <> String.Empty Then
-                ' Each part ends with ",+", so street "1 Main St" and city "Austin" give q=1 Main
-                ' St,+Austin,+ with a trailing separator.
-                mapUrl.Append(street & ",+")
+                ' Each part is URL-encoded and ends with ",+", so street "1 Main St" and city "Austin"
+                ' give q=1+Main+St,+Austin,+ with a trailing separator.
+                mapUrl.Append(Net.WebUtility.UrlEncode(street) & ",+")
             End If
             If Me.TextBox_city.Text <> String.Empty Then
-                mapUrl.Append(city & ",+")
+                mapUrl.Append(Net.WebUtility.UrlEncode(city) & ",+")
             End If
             If Me.TextBox_state.Text <> String.Empty Then
-                mapUrl.Append(state & ",+")
+                mapUrl.Append(Net.WebUtility.UrlEncode(state) & ",+")
             End If
             If Me.TextBox_zip.Text <> String.Empty Then
-                mapUrl.Append(zip & ",+")
+                mapUrl.Append(Net.WebUtility.UrlEncode(zip) & ",+")
             End If
             Me.WebBrowser1.Navigate(mapUrl.ToString())
         Catch ex As Exception

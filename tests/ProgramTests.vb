@@ -43,7 +43,7 @@ Public Class ProgramTests
             tracker.TextBox_street.Text = "1 Main St"
             tracker.TextBox_city.Text = "Austin"
             tracker.Button1.PerformClick()
-            Assert.Equal("http://maps.google.com/maps?q=1 Main St,+Austin,+", tracker.WebBrowser1.Url.OriginalString)
+            Assert.Equal("http://maps.google.com/maps?q=1+Main+St,+Austin,+", tracker.WebBrowser1.Url.OriginalString)
 
             tracker.TextBox_street.Text = ""
             tracker.TextBox_city.Text = ""
@@ -51,6 +51,11 @@ Public Class ProgramTests
             tracker.TextBox_zip.Text = "78701"
             tracker.Button1.PerformClick()
             Assert.Equal("http://maps.google.com/maps?q=TX,+78701,+", tracker.WebBrowser1.Url.OriginalString)
+
+            tracker.TextBox_street.Text = "12 Oak St #4"
+            tracker.TextBox_city.Text = "Ben & Jerry Town"
+            tracker.Button1.PerformClick()
+            Assert.Equal("http://maps.google.com/maps?q=12+Oak+St+%234,+Ben+%26+Jerry+Town,+TX,+78701,+", tracker.WebBrowser1.Url.OriginalString)
         End Using
     End Sub
 End Class
